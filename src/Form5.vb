@@ -84,8 +84,9 @@ Public Class Form5
         RichTextBox16.Text = rText16
         'このフォームを印刷する
         Me.Refresh()
-        ' The capture copies pixels from the screen, so the Refresh above must paint the new text
-        ' first, and the window must stay uncovered until the copy is done.
+        Application.DoEvents()
+        ' The capture copies pixels from the screen, so the Refresh and DoEvents above must let the
+        ' boxes paint the new text first, and the window must stay uncovered until the copy is done.
         Me.PrintForm(Me)
         Close()
     End Sub

@@ -1,0 +1,80 @@
+Imports System.Windows.Forms
+Imports Xunit
+Imports WindowsApplication1
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The search dialog, driven through its buttons on the display, on a folder tree made here.
+''' </summary>
+Public Class Form3Tests
+    Implements IDisposable
+
+    Private ReadOnly root As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly search As Form3
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(IO.Path.Combine(root, "sub"))
+        IO.File.WriteAllText(IO.Path.Combine(root, "apple.ques"), "")
+        IO.File.WriteAllText(IO.Path.Combine(root, "sub", "banana.ques"), "")
+        IO.File.WriteAllText(IO.Path.Combine(root, "sub", "cherry.txt"), "")
+        Module1.Log = root & "\"
+        Module1.load1 = Nothing
+        search = New Form3
+        search.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        search.Dispose()
+        IO.Directory.Delete(root, True)
+    End Sub
+
+    Private Function Found() As String()
+        Return search.ListBox1.Items.Cast(Of String)().OrderBy(Function(n) n).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SearchListsQuestionFilesInSubFoldersWithAndWithoutKeyword()
+        Assert.Equal(Module1.Log, search.MaskedTextBox1.Text)
+        search.Button3.PerformClick()
+        Assert.Equal({"apple", "banana"}, Found())
+        search.TextBox1.Text = "nan"
+        search.Button3.PerformClick()
+        Assert.Equal({"banana"}, Found())
+    End Sub
+
+    <Fact>
+    Public Sub PickingWithNothingSelectedDoesNothing()
+        search.Button3.PerformClick()
+        search.Button4.PerformClick()
+        Assert.Null(Module1.load1)
+        Assert.True(search.Visible)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub PickingAResultHandsItsPathToTheCaller(doubleClick As Boolean)
+        Module1.cansel = True
+        search.Button3.PerformClick()
+        search.ListBox1.SelectedItem = "banana"
+        If doubleClick Then
+            GetType(ListBox).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(search.ListBox1, {EventArgs.Empty})
+        Else
+            search.Button4.PerformClick()
+        End If
+        Assert.EndsWith("banana", Module1.load1)
+        Assert.True(IO.File.Exists(Module1.load1 & ".ques"))
+        Assert.False(Module1.cansel)
+        Assert.True(search.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CancelTellsTheCallerToStop()
+        Module1.cansel = False
+        search.Button2.PerformClick()
+        Assert.True(Module1.cansel)
+        Assert.True(search.IsDisposed)
+    End Sub
+
+End Class
