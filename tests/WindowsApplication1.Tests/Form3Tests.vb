@@ -51,18 +51,13 @@ Public Class Form3Tests
         Assert.True(search.Visible)
     End Sub
 
-    <Theory>
-    <InlineData(False)>
-    <InlineData(True)>
-    Public Sub PickingAResultHandsItsPathToTheCaller(doubleClick As Boolean)
+    ''' <summary>選択 is run whole by ProgramTests; this is the double-click.</summary>
+    <Fact>
+    Public Sub DoubleClickingAResultHandsItsPathToTheCaller()
         Module1.cansel = True
         search.Button3.PerformClick()
         search.ListBox1.SelectedItem = "banana"
-        If doubleClick Then
-            GetType(ListBox).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(search.ListBox1, {EventArgs.Empty})
-        Else
-            search.Button4.PerformClick()
-        End If
+        GetType(ListBox).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(search.ListBox1, {EventArgs.Empty})
         Assert.EndsWith("banana", Module1.load1)
         Assert.True(IO.File.Exists(Module1.load1 & ".ques"))
         Assert.False(Module1.cansel)
