@@ -42,14 +42,13 @@ Public Class Form5Tests
             tool.StandardOutput.BaseStream.CopyTo(buffer)
             tool.WaitForExit()
             If tool.ExitCode <> 0 Then Return Nothing
-            ' A PGM: a text header of four fields (P5, width, height, maxval), then one byte a pixel.
+            ' pdftoppm's PGM: three header lines (P5, width and height, maxval), then one byte a pixel.
             Dim data() As Byte = buffer.ToArray()
-            Dim fields As Integer = 0, i As Integer = 0
-            While fields < 4
-                If Char.IsWhiteSpace(ChrW(data(i))) AndAlso Not Char.IsWhiteSpace(ChrW(data(i - 1))) Then fields += 1
-                i += 1
-            End While
-            Return data.Skip(i).ToArray()
+            Dim pixels As Integer = 0
+            For line As Integer = 1 To 3
+                pixels = Array.IndexOf(data, CByte(10), pixels) + 1
+            Next
+            Return data.Skip(pixels).ToArray()
         End Using
     End Function
 
