@@ -84,9 +84,15 @@ Public Class Form3
                 ListBox1.Items.Clear()
                 ListBox2.Items.Clear()
                 Dim files() As String  '任意の変数名を設定する
-                files = System.IO.Directory.GetFiles(MaskedTextBox1.Text, _
-                        "**.ques", _
-                        System.IO.SearchOption.AllDirectories)
+                Try
+                    files = System.IO.Directory.GetFiles(MaskedTextBox1.Text, _
+                            "**.ques", _
+                            System.IO.SearchOption.AllDirectories)
+                Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+                    ' The folder was deleted since it was chosen, or a sub-folder may not be read.
+                    MsgBox("検索できませんでした" & vbCrLf & ex.Message)
+                    Exit Sub
+                End Try
                 Dim filepath As String
                 For Each filepath In files
                     'フルパスを取得する
@@ -113,9 +119,15 @@ Public Class Form3
                 Dim files() As String  '任意の変数名を設定する
                 ' The keyword goes straight into the search pattern, so any * or ? typed in it
                 ' acts as a wildcard.
-                files = System.IO.Directory.GetFiles(MaskedTextBox1.Text, _
-                        "*" & TextBox1.Text & "*.ques", _
-                        System.IO.SearchOption.AllDirectories)
+                Try
+                    files = System.IO.Directory.GetFiles(MaskedTextBox1.Text, _
+                            "*" & TextBox1.Text & "*.ques", _
+                            System.IO.SearchOption.AllDirectories)
+                Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is ArgumentException
+                    ' As above, or the keyword holds a path separator or other characters no pattern takes.
+                    MsgBox("検索できませんでした" & vbCrLf & ex.Message)
+                    Exit Sub
+                End Try
                 Dim filepath As String
                 For Each filepath In files
                     'フルパスを取得する

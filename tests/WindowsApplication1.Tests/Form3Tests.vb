@@ -43,6 +43,39 @@ Public Class Form3Tests
         Assert.Equal({"banana"}, Found())
     End Sub
 
+    ''' <summary>Clicks 検索 and counts the message boxes shown meanwhile, each closed as a user would.</summary>
+    Private Function MessagesOnSearch() As Integer
+        Dim shown As Integer = 0
+        Using user As New Timer With {.Interval = 200}
+            AddHandler user.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot search).ToArray()
+                        shown += 1
+                        box.Close()
+                    Next
+                End Sub
+            user.Start()
+            search.Button3.PerformClick()
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub SearchThatCannotRunSaysSoAndListsNothing()
+        search.Button3.PerformClick()
+        search.TextBox1.Text = "a/b"
+        Assert.Equal(1, MessagesOnSearch())
+        Assert.Empty(search.ListBox1.Items)
+        search.TextBox1.Text = ""
+        IO.Directory.Move(root, root & "gone")
+        Try
+            Assert.Equal(1, MessagesOnSearch())
+        Finally
+            IO.Directory.Move(root & "gone", root)
+        End Try
+        Assert.Empty(search.ListBox1.Items)
+    End Sub
+
     <Fact>
     Public Sub PickingWithNothingSelectedDoesNothing()
         search.Button3.PerformClick()
