@@ -9,6 +9,8 @@ Module Program
         Do
             ' A new Form3 each time, so that its Load shows the folder kept in Log.
             Dim search As New Form3
+            ' Only a pick (選択 or a double-click) clears this, so closing the dialog any other way ends too.
+            cansel = True
             search.ShowDialog()
             If cansel Then
                 Exit Do

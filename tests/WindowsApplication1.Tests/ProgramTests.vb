@@ -3,7 +3,7 @@ Imports Xunit
 Imports WindowsApplication1
 
 ''' <summary>
-''' The start, run whole: a timer plays the user, who picks a file in the search dialog, then cancels it.
+''' The start, run whole: a timer plays the user, who picks a file in the search dialog, then closes it without a pick.
 ''' </summary>
 Public Class ProgramTests
 
@@ -25,6 +25,8 @@ Public Class ProgramTests
                         search.Button3.PerformClick()
                         search.ListBox1.SelectedIndex = 0
                         search.Button4.PerformClick()
+                    ElseIf searches = 2 Then
+                        search.Close()
                     Else
                         search.Button2.PerformClick()
                     End If
