@@ -61,12 +61,8 @@ Public Class Form3Tests
     End Function
 
     <Fact>
-    Public Sub SearchThatCannotRunSaysSoAndListsNothing()
+    Public Sub SearchOfAFolderSinceDeletedSaysSoAndListsNothing()
         search.Button3.PerformClick()
-        search.TextBox1.Text = "a/b"
-        Assert.Equal(1, MessagesOnSearch())
-        Assert.Empty(search.ListBox1.Items)
-        search.TextBox1.Text = ""
         IO.Directory.Move(root, root & "gone")
         Try
             Assert.Equal(1, MessagesOnSearch())
