@@ -23,7 +23,6 @@ Public Class Form3
             Exit Sub
         End If
         LoadFile = True
-        Dim exe As String = System.IO.Path.GetExtension(ListBox1.Text)
         ' ListBox2 holds the full paths in the same order as the names in ListBox1, so the
         ' selected index of ListBox1 picks the matching path. Both lists must always be filled
         ' from the same files array.
@@ -50,7 +49,6 @@ Public Class Form3
             Exit Sub
         End If
         LoadFile = True
-        Dim exe As String = System.IO.Path.GetExtension(ListBox1.Text)
         load1 = ListBox2.Items(ListBox1.SelectedIndex)
         If InStr(1, load1, ".") > 0 Then '.が存在する場合
             load1 = Microsoft.VisualBasic.Left(load1, InStrRev(load1, ".") - 1)  '一番最後の点の位置を求めて文字切り出し関数に渡す
